@@ -1,9 +1,3 @@
-using System.Net.Sockets;
-using System.Security.Principal;
-using System.Windows.Forms;
-
-using System.Drawing.Text;
-
 namespace ACSClient
 {
     /// <summary>
